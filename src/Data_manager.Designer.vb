@@ -21,6 +21,8 @@ Partial Class Data_manager
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.Button1 = New System.Windows.Forms.Button()
+        Me.Button2 = New System.Windows.Forms.Button()
+        Me.log_file = New System.Windows.Forms.OpenFileDialog()
         Me.SuspendLayout()
         '
         'Button1
@@ -32,9 +34,23 @@ Partial Class Data_manager
         Me.Button1.Text = "走行条件の入力"
         Me.Button1.UseVisualStyleBackColor = True
         '
+        'Button2
+        '
+        Me.Button2.Location = New System.Drawing.Point(12, 48)
+        Me.Button2.Name = "Button2"
+        Me.Button2.Size = New System.Drawing.Size(200, 30)
+        Me.Button2.TabIndex = 1
+        Me.Button2.Text = "走行条件の表示"
+        Me.Button2.UseVisualStyleBackColor = True
+        '
+        'log_file
+        '
+        Me.log_file.Filter = "Log (*.dr)|*.dr"
+        '
         'Data_manager
         '
-        Me.ClientSize = New System.Drawing.Size(224, 54)
+        Me.ClientSize = New System.Drawing.Size(224, 90)
+        Me.Controls.Add(Me.Button2)
         Me.Controls.Add(Me.Button1)
         Me.Name = "Data_manager"
         Me.Text = "Data_manager"
@@ -42,4 +58,6 @@ Partial Class Data_manager
 
     End Sub
     Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents log_file As System.Windows.Forms.OpenFileDialog
 End Class

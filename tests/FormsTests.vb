@@ -96,6 +96,32 @@ Public Class FormsTests
         Assert.Equal(4, Directory.GetFiles(folder).Length)
     End Sub
 
+    <Fact>
+    Public Sub ViewShowsTheConditionsWrittenForALog()
+        Dim entry = EntryFormWithLogs()
+        entry.place.Text = "鈴鹿"
+        entry.year.Text = "2026"
+        entry.month.Text = "12"
+        entry.day.Text = "16"
+        entry.weather.Text = "雨"
+        entry.name1.Text = "田中"
+        entry.other.Text = "ドライ"
+        entry.dr_file_check.SetItemChecked(entry.dr_file_check.Items.IndexOf(Path.Combine(folder, "a.dr")), True)
+        AnswerDialog(AddressOf entry.Button2.PerformClick, Sub(d) d.Close())
+        Dim main = MyProject.Forms.Data_manager
+        main.Show()
+        AnswerDialog(AddressOf main.Button2.PerformClick, Sub(d) d.CancelButton.PerformClick())
+        Assert.Empty(Application.OpenForms.OfType(Of Global.Data_manager.Condition)())
+        main.log_file.InitialDirectory = folder
+        main.log_file.FileName = "a.dr"
+        AnswerDialog(AddressOf main.Button2.PerformClick, Sub(d) d.AcceptButton.PerformClick())
+        Dim view = MyProject.Forms.Condition
+        Assert.True(view.Visible)
+        Assert.Equal({"走行日：2026/12/16", "天候：雨", "気温：", "湿度：", "場所：鈴鹿", "ライダー1：田中", "ライダー2：", "ライダー3："},
+                     {view.data.Text, view.weather.Text, view.temp.Text, view.humi.Text, view.place.Text, view.name1.Text, view.name2.Text, view.name3.Text})
+        Assert.Equal({"ドライ"}, view.bikou.Items.Cast(Of String)())
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()
             f.Close()
