@@ -34,6 +34,18 @@ Public Class FormsTests
         Return entry
     End Function
 
+    ' Fills the entry form's fields in the order they are written, ticks a.dr and writes; returns
+    ' the caption of the message that follows.
+    Private Function WriteConditionsForLogA(ByVal values As String()) As String
+        Dim entry = EntryFormWithLogs()
+        Dim fields = {entry.place, entry.year, entry.month, entry.day, entry.weather, entry.temp, entry.humi, entry.name1, entry.name2, entry.name3, entry.other}
+        For i = 0 To fields.Length - 1
+            fields(i).Text = values(i)
+        Next
+        entry.dr_file_check.SetItemChecked(entry.dr_file_check.Items.IndexOf(Path.Combine(folder, "a.dr")), True)
+        Return AnswerDialog(AddressOf entry.Button2.PerformClick, Sub(d) d.Close())
+    End Function
+
     <Fact>
     Public Sub StartOpensTheMainWindow()
         Dim opened As Form = Nothing
@@ -75,15 +87,8 @@ Public Class FormsTests
 
     <Fact>
     Public Sub WriteGivesShiftJisDrdBesideEachTickedLog()
-        Dim entry = EntryFormWithLogs()
         Dim values = {"鈴鹿", "2026", "12", "16", "晴れ", "12.5", "", "田中", "佐藤", "", "ドライ"}
-        Dim fields = {entry.place, entry.year, entry.month, entry.day, entry.weather, entry.temp, entry.humi, entry.name1, entry.name2, entry.name3, entry.other}
-        For i = 0 To fields.Length - 1
-            fields(i).Text = values(i)
-        Next
-        Dim log = entry.dr_file_check.Items.IndexOf(Path.Combine(folder, "a.dr"))
-        entry.dr_file_check.SetItemChecked(log, True)
-        Assert.Equal("Message", AnswerDialog(AddressOf entry.Button2.PerformClick, Sub(d) d.Close()))
+        Assert.Equal("Message", WriteConditionsForLogA(values))
         Dim expected = Text.Encoding.GetEncoding(932).GetBytes(String.Concat(values.Select(Function(v) v & Environment.NewLine)))
         Assert.Equal(expected, File.ReadAllBytes(Path.Combine(folder, "a.drd")))
         Assert.False(File.Exists(Path.Combine(folder, "B.DRd")))
@@ -98,16 +103,7 @@ Public Class FormsTests
 
     <Fact>
     Public Sub ViewShowsTheConditionsWrittenForALog()
-        Dim entry = EntryFormWithLogs()
-        entry.place.Text = "鈴鹿"
-        entry.year.Text = "2026"
-        entry.month.Text = "12"
-        entry.day.Text = "16"
-        entry.weather.Text = "雨"
-        entry.name1.Text = "田中"
-        entry.other.Text = "ドライ"
-        entry.dr_file_check.SetItemChecked(entry.dr_file_check.Items.IndexOf(Path.Combine(folder, "a.dr")), True)
-        AnswerDialog(AddressOf entry.Button2.PerformClick, Sub(d) d.Close())
+        WriteConditionsForLogA({"鈴鹿", "2026", "12", "16", "雨", "", "", "田中", "", "", "ドライ"})
         Dim main = MyProject.Forms.Data_manager
         main.Show()
         AnswerDialog(AddressOf main.Button2.PerformClick, Sub(d) d.CancelButton.PerformClick())
