@@ -45,7 +45,7 @@ Partial Class Data_manager
         '
         'log_file
         '
-        Me.log_file.Filter = "Log (*.dr)|*.dr"
+        Me.log_file.Filter = "Log (*.dr)|*.dr;*.DR"
         '
         'Data_manager
         '
