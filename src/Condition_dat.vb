@@ -33,21 +33,21 @@ Public Class Condition_dat
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
 
-        Dim i As Integer = 0
+        Dim checked_count As Integer = 0
         Dim checked_index As Object
         ' With nothing ticked the count stays 0, no file is written, and "Finished" is still
         ' shown.
         For Each checked_index In dr_file_check.CheckedIndices
-            i += 1
+            checked_count += 1
         Next
-        Dim count = 0
+        Dim index = 0
         Dim file As String
         Dim sw As System.IO.StreamWriter
-        While count <> i
+        While index <> checked_count
             ' The companion name is the ticked path plus "d", so "run1.dr" gets "run1.drd" in the
             ' same folder.
-            file = dr_file_check.CheckedItems.Item(count) & "d"
-            count += 1
+            file = dr_file_check.CheckedItems.Item(index) & "d"
+            index += 1
 
             ' Code page 932 is Shift_JIS. FileMode.Create overwrites an existing companion file
             ' without asking.
