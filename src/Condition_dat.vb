@@ -14,17 +14,17 @@ Public Class Condition_dat
         log_folder.Description = "Select folder"
         Dim folderpath As String
         Dim ReadDr As DialogResult = log_folder.ShowDialog()
-        Dim file_list As String
+        Dim file_path As String
         Dim file_extension As String
         If ReadDr = Windows.Forms.DialogResult.OK Then
             folderpath = log_folder.SelectedPath
             dr_file_check.Items.Clear()
-            For Each file_list In System.IO.Directory.GetFiles(folderpath)
-                file_extension = System.IO.Path.GetExtension(file_list)
+            For Each file_path In System.IO.Directory.GetFiles(folderpath)
+                file_extension = System.IO.Path.GetExtension(file_path)
                 ' The comparison ignores case, so ".DR" files are listed too, while ".drd"
                 ' companion files never are.
                 If String.Compare(file_extension, ".dr", True) = 0 Then
-                    dr_file_check.Items.Add(file_list)
+                    dr_file_check.Items.Add(file_path)
                 End If
             Next
         End If
