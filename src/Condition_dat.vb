@@ -54,9 +54,9 @@ Public Class Condition_dat
             sw = New System.IO.StreamWriter(New System.IO.FileStream(file, IO.FileMode.Create), System.Text.Encoding.GetEncoding(932))
 
             'ファイルに書き込む
-            sw.WriteLine(place.Text)
             ' Each field takes one line in this fixed order. An empty field still writes an empty
             ' line, so positions never shift.
+            sw.WriteLine(place.Text)
             sw.WriteLine(year.Text)
             sw.WriteLine(month.Text)
             sw.WriteLine(day.Text)
