@@ -22,7 +22,7 @@ Partial Class Condition
     'コード エディタを使って変更しないでください。
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.data = New System.Windows.Forms.Label()
+        Me.run_date = New System.Windows.Forms.Label()
         Me.weather = New System.Windows.Forms.Label()
         Me.temp = New System.Windows.Forms.Label()
         Me.humi = New System.Windows.Forms.Label()
@@ -33,15 +33,15 @@ Partial Class Condition
         Me.bikou = New System.Windows.Forms.ListBox()
         Me.SuspendLayout()
         '
-        'data
+        'run_date
         '
-        Me.data.AutoSize = True
-        Me.data.Font = New System.Drawing.Font("MS UI Gothic", 10.2!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.data.Location = New System.Drawing.Point(12, 20)
-        Me.data.Name = "data"
-        Me.data.Size = New System.Drawing.Size(68, 17)
-        Me.data.TabIndex = 0
-        Me.data.Text = "走行日："
+        Me.run_date.AutoSize = True
+        Me.run_date.Font = New System.Drawing.Font("MS UI Gothic", 10.2!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.run_date.Location = New System.Drawing.Point(12, 20)
+        Me.run_date.Name = "run_date"
+        Me.run_date.Size = New System.Drawing.Size(68, 17)
+        Me.run_date.TabIndex = 0
+        Me.run_date.Text = "走行日："
         '
         'weather
         '
@@ -137,14 +137,14 @@ Partial Class Condition
         Me.Controls.Add(Me.humi)
         Me.Controls.Add(Me.temp)
         Me.Controls.Add(Me.weather)
-        Me.Controls.Add(Me.data)
+        Me.Controls.Add(Me.run_date)
         Me.Name = "Condition"
         Me.Text = "Condition"
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents data As System.Windows.Forms.Label
+    Friend WithEvents run_date As System.Windows.Forms.Label
     Friend WithEvents weather As System.Windows.Forms.Label
     Friend WithEvents temp As System.Windows.Forms.Label
     Friend WithEvents humi As System.Windows.Forms.Label

@@ -16,7 +16,7 @@ Public Class Data_manager
         Dim year As String = sr.ReadLine()
         Dim month As String = sr.ReadLine()
         Dim day As String = sr.ReadLine()
-        Condition.data.Text = "走行日：" & year & "/" & month & "/" & day
+        Condition.run_date.Text = "走行日：" & year & "/" & month & "/" & day
         Condition.weather.Text = "天候：" & sr.ReadLine()
         Condition.temp.Text = "気温：" & sr.ReadLine()
         Condition.humi.Text = "湿度：" & sr.ReadLine()

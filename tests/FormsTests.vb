@@ -114,7 +114,7 @@ Public Class FormsTests
         Dim view = MyProject.Forms.Condition
         Assert.True(view.Visible)
         Assert.Equal({"走行日：2026/12/16", "天候：雨", "気温：", "湿度：", "場所：鈴鹿", "ライダー1：田中", "ライダー2：", "ライダー3："},
-                     {view.data.Text, view.weather.Text, view.temp.Text, view.humi.Text, view.place.Text, view.name1.Text, view.name2.Text, view.name3.Text})
+                     {view.run_date.Text, view.weather.Text, view.temp.Text, view.humi.Text, view.place.Text, view.name1.Text, view.name2.Text, view.name3.Text})
         Assert.Equal({"ドライ"}, view.bikou.Items.Cast(Of String)())
     End Sub
 
